@@ -3,7 +3,7 @@ Public Class Form1
         ' Sum of the five exam percentages times 0.2. Each box keeps the default 0–100 range, so
         ' this part is 0–100. Example: 80+90+70+60+100 = 400, giving 80. Every later += reads Text
         ' back as a number, so Text must hold only a number.
-        wynik.Text = Convert.ToDouble(ANGGIM.Value() + POLGIM.Value() + MATGIM.Value() + HISGIM.Value() + PRZGIM.Value()) * 0.2
+        wynik.Text = (ANGGIM.Value() + POLGIM.Value() + MATGIM.Value() + HISGIM.Value() + PRZGIM.Value()) * 0.2
         ' Grades are limited to 2–6, so exactly one case always matches: 2→2, 3→8, 4→14, 5→17,
         ' 6→18. The four grades give at most 72.
         Select Case ocena1.Value
@@ -38,7 +38,7 @@ Public Class Form1
             wynik.Text += 7
         End If
         ' Achievements are 0–21. With the honours 7, the total is at most 100+72+7+21 = 200.
-        wynik.Text += Convert.ToDouble(szczegolne.Value())
+        wynik.Text += szczegolne.Value()
     End Sub
 
     Private Sub WyczyśćToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles WyczyśćToolStripMenuItem.Click
