@@ -63,7 +63,7 @@ Public Class Form1
     End Sub
 
     Private Sub SaveToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SaveToolStripMenuItem.Click
-        Dim reply As String, pas As String, what As String
+        Dim reply As Integer, pas As String, what As String
         ' Only Yes saves. No and Cancel leave the stored summary unchanged.
         reply = MsgBox("Czy chcesz zapisać obecny wynik", MsgBoxStyle.YesNoCancel)
         If reply = vbYes Then
