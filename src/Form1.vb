@@ -1,5 +1,5 @@
 Public Class Form1
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles licz.Click
+    Private Sub licz_Click(sender As Object, e As EventArgs) Handles licz.Click
         ' Sum of the five exam percentages times 0.2. Each box keeps the default 0–100 range, so
         ' this part is 0–100. Example: 80+90+70+60+100 = 400, giving 80. Every later += reads Text
         ' back as a number, so Text must hold only a number.
