@@ -57,7 +57,7 @@ Partial Class Form1
         Me.LiczToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripMenuItem2 = New System.Windows.Forms.ToolStripSeparator()
         Me.ZakończToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.SaveResultToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.WynikiToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.SaveToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripMenuItem3 = New System.Windows.Forms.ToolStripSeparator()
         Me.PokażToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -367,7 +367,7 @@ Partial Class Form1
         '
         'MenuStrip1
         '
-        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ProgramToolStripMenuItem, Me.SaveResultToolStripMenuItem})
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ProgramToolStripMenuItem, Me.WynikiToolStripMenuItem})
         Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip1.Name = "MenuStrip1"
         Me.MenuStrip1.Size = New System.Drawing.Size(406, 24)
@@ -409,12 +409,12 @@ Partial Class Form1
         Me.ZakończToolStripMenuItem.Size = New System.Drawing.Size(119, 22)
         Me.ZakończToolStripMenuItem.Text = "Zakończ"
         '
-        'SaveResultToolStripMenuItem
+        'WynikiToolStripMenuItem
         '
-        Me.SaveResultToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.SaveToolStripMenuItem, Me.ToolStripMenuItem3, Me.PokażToolStripMenuItem, Me.ToolStripMenuItem4, Me.WyczyśćOstatniWynikToolStripMenuItem})
-        Me.SaveResultToolStripMenuItem.Name = "SaveResultToolStripMenuItem"
-        Me.SaveResultToolStripMenuItem.Size = New System.Drawing.Size(55, 20)
-        Me.SaveResultToolStripMenuItem.Text = "Wyniki"
+        Me.WynikiToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.SaveToolStripMenuItem, Me.ToolStripMenuItem3, Me.PokażToolStripMenuItem, Me.ToolStripMenuItem4, Me.WyczyśćOstatniWynikToolStripMenuItem})
+        Me.WynikiToolStripMenuItem.Name = "WynikiToolStripMenuItem"
+        Me.WynikiToolStripMenuItem.Size = New System.Drawing.Size(55, 20)
+        Me.WynikiToolStripMenuItem.Text = "Wyniki"
         '
         'SaveToolStripMenuItem
         '
@@ -520,7 +520,7 @@ Partial Class Form1
     Friend WithEvents LiczToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripMenuItem2 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents ZakończToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents SaveResultToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents WynikiToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SaveToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripMenuItem3 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents PokażToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

@@ -58,7 +58,7 @@ Public Class Form1
         Me.Close()
     End Sub
 
-    Private Sub SaveResultToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SaveResultToolStripMenuItem.Click
+    Private Sub WynikiToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles WynikiToolStripMenuItem.Click
 
     End Sub
 

@@ -123,7 +123,7 @@ Public Class Form1Tests
     Public Sub Wyniki_NotAnsweredYes_KeepsTheStoredText(item As String, button As String)
         My.MySettings.Default.lastone = "Końcowy wynik: 148"
         Answer(button)
-        form.SaveResultToolStripMenuItem.DropDownItems(item).PerformClick()
+        form.WynikiToolStripMenuItem.DropDownItems(item).PerformClick()
         Assert.Equal("Końcowy wynik: 148", My.MySettings.Default.lastone)
     End Sub
 End Class
